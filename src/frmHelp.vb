@@ -1,0 +1,40 @@
+Public Class frmHelp
+
+#Region "ヘルプ"
+    Private Sub frmHelp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Dim Fnum As Integer
+        Dim txtData, HelpText As String
+
+        TopMost = True
+        Me.Location = New Point(FrmMain.Left, FrmMain.Top)
+        txtHelp.Top = 0
+        txtHelp.Left = 0
+        txtHelp.Text = ""
+
+        ' The help file is looked up in the current directory, which can differ from the program
+        ' folder.
+        HelpText = CurDir()
+        ' Adds a backslash only when the path does not already end with one, as a root like "C:\"
+        ' does.
+        If Strings.Right(HelpText, 1) <> "\" Then HelpText = HelpText & "\"
+
+        HelpText = HelpText & "MultiReplace.txt"
+
+        If Dir(HelpText) <> "" Then
+            Fnum = FreeFile()
+            FileOpen(Fnum, HelpText, OpenMode.Input)
+            Do While Not EOF(Fnum)
+                txtData = LineInput(Fnum)
+                ' Every line gets a CrLf in front, so the text starts with an empty line.
+                txtHelp.Text = txtHelp.Text & vbCrLf & txtData
+            Loop
+            FileClose(Fnum)
+        Else
+            txtHelp.Text = "(ヘルプファイル MultiReplace.txt がありません)"
+        End If
+
+    End Sub
+#End Region
+
+End Class

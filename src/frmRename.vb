@@ -1,0 +1,107 @@
+Public Class frmRename
+
+    ''' <summary>
+    ''' Matches the group enabling to the chosen mode, the same way rbnAddString_CheckedChanged
+    ''' does.
+    ''' </summary>
+    Private Sub frmRename_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If rbnAddString.Checked = True Then
+            GroupBox1.Enabled = True
+            GroupBox2.Enabled = False
+        Else
+            GroupBox1.Enabled = False
+            GroupBox2.Enabled = True
+        End If
+        TopMost = True
+        Me.Location = New Point(FrmMain.Left, FrmMain.Top)
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Dim addStr, addStr2, Flg As String
+        Dim k, n As Integer
+
+        If rbnAddString.Checked = True Then
+            addStr = txtAddString.Text
+
+            ' Blank or all-space input is replaced by caption(32) and written back to the box, so
+            ' the check below tests the default.
+            If RTrim(addStr) = "" Then
+                txtAddString.Text = caption(32)
+                addStr = caption(32)
+            End If
+
+            ' Characters rejected in a file name, comma and semicolon included. The check reads
+            ' the box text, which is not trimmed.
+            Flg = "\/:,;*?" & """" & "<>|"
+
+            For k = 1 To Len(Flg)
+                If InStr(txtAddString.Text, Mid(Flg, k, 1), CompareMethod.Binary) <> 0 Then
+                    MessageBox.Show(message(2) & vbCrLf & _
+                                    "                " & Flg, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+                    Exit Sub
+                End If
+            Next
+            ' The name arrays are used from index 1 to goodFileNamesNumber.
+            If goodFileNamesNumber >= 1 Then
+                For n = 1 To goodFileNamesNumber
+                    ' k is the position of the last dot. With "_x", "a.b.txt" becomes "a.b_x.txt",
+                    ' and "readme" with no dot becomes "readme_x".
+                    k = InStrRev(fileNamesOrgFn(n), ".")
+                    If optAddHead.Checked = True Then
+                        fileNamesNewFn(n) = LTrim(addStr) & fileNamesOrgFn(n)
+                    ElseIf k <> 0 Then
+                        fileNamesNewFn(n) = Strings.Left(fileNamesOrgFn(n), k - 1) _
+                            & RTrim(addStr) & "." & Strings.Right(fileNamesOrgFn(n), Len(fileNamesOrgFn(n)) - k)
+                    Else
+                        fileNamesNewFn(n) = fileNamesOrgFn(n) & RTrim(addStr)
+                    End If
+                    newFileNames(n) = defDrive & defDir & fileNamesNewFn(n)
+                    orgFileNames(n) = defDrive & defDir & fileNamesOrgFn(n)
+                Next
+            End If
+        Else
+            addStr2 = txtAddFolder.Text
+
+            Flg = "\/:,;*?" & """" & "<>|"
+            If RTrim(addStr2) = "" Then
+                txtAddFolder.Text = caption(32)
+                addStr2 = caption(32)
+            End If
+
+            For k = 1 To Len(Flg)
+                If InStr(txtAddFolder.Text, Mid(Flg, k, 1), CompareMethod.Binary) <> 0 Then
+                    MessageBox.Show(message(2) & vbCrLf & _
+                   "                " & Flg, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End If
+            Next
+
+            If goodFileNamesNumber >= 1 Then
+                For n = 1 To goodFileNamesNumber
+                    ' The file name stays the same and only the folder changes, for example defDir
+                    ' & "done\" & "a.txt".
+                    fileNamesNewFn(n) = fileNamesOrgFn(n)
+                    newFileNames(n) = defDrive & defDir & addStr2 & "\" & fileNamesOrgFn(n)
+                    orgFileNames(n) = defDrive & defDir & fileNamesOrgFn(n)
+                Next
+            End If
+            ' This uses the box text, which equals addStr2 after the default was filled in.
+            newFolderPath = defDrive & defDir & txtAddFolder.Text
+        End If
+        FrmMain.displayFileNames()
+        ' Hide keeps the instance, so the entered text is still there next time.
+        Me.Hide()
+        FrmMain.btnStart.Enabled = True
+    End Sub
+
+    Private Sub rbnAddString_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbnAddString.CheckedChanged
+        If rbnAddString.Checked = True Then
+            GroupBox1.Enabled = True
+            GroupBox2.Enabled = False
+        Else
+            GroupBox1.Enabled = False
+            GroupBox2.Enabled = True
+        End If
+    End Sub
+End Class
