@@ -351,6 +351,50 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
+    ''' Sets every setting that save_config_file writes back to its default. startingMode stays 1
+    ''' until the caller's setList, so the values that load_config_file reads next do not run the
+    ''' change handlers.
+    ''' </summary>
+    Public Sub initialize()
+        Dim i As Integer
+
+        tabList.SelectedTab = TabPage1
+        startingMode = 1
+        chkRemoveSpace.Checked = False
+        chkRemoveSpace2.Checked = False
+        chkRemoveHeadSpace.Checked = False
+        chkRemoveHeadSpace2.Checked = False
+        chkSplitString.Checked = False
+        For i = 0 To 99
+            replaceList(i) = ""
+            replaceSeparator(i) = ","
+            meta(i) = False
+            optList(i).Checked = False
+        Next i
+        currentList = 0
+        currentListPage1 = 0
+        currentListPage2 = 20
+        currentListPage3 = 40
+        currentListPage4 = 60
+        currentListPage5 = 80
+        optList(currentListPage1).Checked = True
+        optList(currentListPage2).Checked = True
+        optList(currentListPage3).Checked = True
+        optList(currentListPage4).Checked = True
+        optList(currentListPage5).Checked = True
+        currentTabText = "A"
+        Tabname1 = ""
+        Tabname2 = ""
+        Tabname3 = ""
+        Tabname4 = ""
+        Tabname5 = ""
+        frmRename.rbnAddString.Checked = True
+        frmRename.optAddTail.Checked = True
+        frmRename.txtAddString.Text = caption(32)
+
+    End Sub
+
+    ''' <summary>
     ''' Writes every setting in the exact order load_config_file reads them; any added line must be
     ''' added at the same place in both.
     ''' </summary>

@@ -573,6 +573,58 @@ Partial Public Class FrmMain
 
 #End Region
 
+#Region "起動"
+    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim tempDir As String = Path.GetTempPath()
+
+        myDir = GetAppPath()
+        configFile = myDir & "MultiReplace.cfg"
+        orgTempFile = tempDir & "MultiReplaceOrg.tmp"
+        newTempFile = tempDir & "MultiReplaceNew.tmp"
+        orgClipboardFile = tempDir & "MultiReplaceClipOrg.tmp"
+        newClipboardFile = tempDir & "MultiReplaceClipNew.tmp"
+        maxTextLength = txtReplaceList.MaxLength
+        ' optList(i) is RadioButton(i + 1), as setCaption numbers them.
+        optList = New RadioButton() {RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10, _
+            RadioButton11, RadioButton12, RadioButton13, RadioButton14, RadioButton15, RadioButton16, RadioButton17, RadioButton18, RadioButton19, RadioButton20, _
+            RadioButton21, RadioButton22, RadioButton23, RadioButton24, RadioButton25, RadioButton26, RadioButton27, RadioButton28, RadioButton29, RadioButton30, _
+            RadioButton31, RadioButton32, RadioButton33, RadioButton34, RadioButton35, RadioButton36, RadioButton37, RadioButton38, RadioButton39, RadioButton40, _
+            RadioButton41, RadioButton42, RadioButton43, RadioButton44, RadioButton45, RadioButton46, RadioButton47, RadioButton48, RadioButton49, RadioButton50, _
+            RadioButton51, RadioButton52, RadioButton53, RadioButton54, RadioButton55, RadioButton56, RadioButton57, RadioButton58, RadioButton59, RadioButton60, _
+            RadioButton61, RadioButton62, RadioButton63, RadioButton64, RadioButton65, RadioButton66, RadioButton67, RadioButton68, RadioButton69, RadioButton70, _
+            RadioButton71, RadioButton72, RadioButton73, RadioButton74, RadioButton75, RadioButton76, RadioButton77, RadioButton78, RadioButton79, RadioButton80, _
+            RadioButton81, RadioButton82, RadioButton83, RadioButton84, RadioButton85, RadioButton86, RadioButton87, RadioButton88, RadioButton89, RadioButton90, _
+            RadioButton91, RadioButton92, RadioButton93, RadioButton94, RadioButton95, RadioButton96, RadioButton97, RadioButton98, RadioButton99, RadioButton100}
+
+        Call set_language()
+        Call load_config_file(configFile)
+        Call enableButton()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the source and the output: the clipboard in clipboard mode, else the dropped files and
+    ''' their output names.
+    ''' </summary>
+    Public Sub displayFileNames()
+        Dim n As Integer
+
+        If clipboardMode = 1 Then
+            lblOrgFilename.Text = caption(4)
+            lblNewFilename.Text = caption(5)
+        ElseIf goodFileNamesNumber = 0 Then
+            lblOrgFilename.Text = caption(3)
+            lblNewFilename.Text = ""
+        Else
+            lblOrgFilename.Text = ""
+            lblNewFilename.Text = ""
+            For n = 1 To goodFileNamesNumber
+                lblOrgFilename.Text = lblOrgFilename.Text & orgFileNames(n) & vbCrLf
+                lblNewFilename.Text = lblNewFilename.Text & newFileNames(n) & vbCrLf
+            Next
+        End If
+    End Sub
+#End Region
+
 #Region "ボタンイベント"
 #Region "置換リストクリア"
     Private Sub btnClearList_Click(sender As System.Object, e As System.EventArgs) Handles btnClearList.Click

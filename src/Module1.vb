@@ -16,6 +16,12 @@ Module Module1
         End Select
     End Function
     ''' <summary>
+    ''' The program's folder, ending in a separator.
+    ''' </summary>
+    Public Function GetAppPath() As String
+        Return System.AppDomain.CurrentDomain.BaseDirectory
+    End Function
+    ''' <summary>
     ''' VB array bounds are inclusive: 100 slots each, indices 0 to 99.
     ''' </summary>
     Public replaceList(99) As String
