@@ -391,6 +391,7 @@ Partial Public Class FrmMain
         frmRename.rbnAddString.Checked = True
         frmRename.optAddTail.Checked = True
         frmRename.txtAddString.Text = caption(32)
+        frmRename.txtAddFolder.Text = caption(32)
 
     End Sub
 

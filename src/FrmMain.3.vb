@@ -121,7 +121,7 @@ Handles chkReplaceMetacharacterMulti.CheckedChanged
 #End Region
 
 #Region "クリップボード"
-    Private Sub btnClipboard_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnClipboard_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClipboard.Click
 
 
         ' clipboardMode is set before displayFileNames so the display shows the clipboard source.

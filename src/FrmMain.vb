@@ -235,7 +235,7 @@ Partial Public Class FrmMain
             newFilename = newClipboardFile
         End If
 
-        r = New StreamReader(orgFilename, System.Text.Encoding.Default)
+        r = New StreamReader(orgFilename, TextFileEncoding.GetEncoding(Encoding1))
 
         '元ファイルの文字列をbuf1に読込
         size = New System.IO.FileInfo(orgFilename)
@@ -385,7 +385,7 @@ Partial Public Class FrmMain
 
                     ' The result is read whole once only to learn whether it ends in CRLF, then
                     ' read again line by line.
-                    Dim r1 As New StreamReader(newFilename, System.Text.Encoding.Default)
+                    Dim r1 As New StreamReader(newFilename, TextFileEncoding.GetEncoding(Encoding1))
                     contents = r1.ReadToEnd
 
                     'ワークファイル末尾の改行をカウント
@@ -398,7 +398,7 @@ Partial Public Class FrmMain
 
                     r1.Close()
 
-                    Dim r2 As New StreamReader(newFilename, System.Text.Encoding.Default)
+                    Dim r2 As New StreamReader(newFilename, TextFileEncoding.GetEncoding(Encoding1))
                     buf1.Length = 0
                     testline = r2.ReadLine()
                     Do Until testline Is Nothing
@@ -625,7 +625,90 @@ Partial Public Class FrmMain
     End Sub
 #End Region
 
+#Region "ファイルのドロップ"
+    Private Sub FrmMain_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.None
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Takes up to 500 dropped files (folders are left out) from index 1, in the folder of the
+    ''' files, and names their outputs by frmRename's current choice.
+    ''' </summary>
+    Private Sub FrmMain_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
+        Dim dropped As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
+        Dim fileName As String
+
+        goodFileNamesNumber = 0
+        For Each fileName In dropped
+            If File.Exists(fileName) And goodFileNamesNumber < 500 Then
+                goodFileNamesNumber = goodFileNamesNumber + 1
+                fileNames(goodFileNamesNumber) = fileName
+                fileNamesOrgFn(goodFileNamesNumber) = Path.GetFileName(fileName)
+                defDir = Path.GetDirectoryName(fileName)
+            End If
+        Next
+        If goodFileNamesNumber = 0 Then Exit Sub
+
+        If Strings.Right(defDir, 1) <> Path.DirectorySeparatorChar Then defDir = defDir & Path.DirectorySeparatorChar
+        defDrive = Path.GetPathRoot(defDir)
+        defDir = Mid(defDir, Len(defDrive) + 1)
+        frmRename.setNewFileNames()
+
+        clipboardMode = 0
+        Call displayFileNames()
+        Call enableButton()
+    End Sub
+#End Region
+
 #Region "ボタンイベント"
+#Region "置換"
+    ''' <summary>
+    ''' Runs main_process on each dropped file, or once on the clipboard, when checkList passes.
+    ''' </summary>
+    Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
+        Dim n As Integer
+
+        Call disableButton()
+        Call rewriteList()
+        If clipboardMode = 0 And goodFileNamesNumber = 0 Then
+            MessageBox.Show(message(3), "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Call enableButton()
+            Exit Sub
+        End If
+
+        If checkList() = 1 Then
+            yesToAllFlag = False
+            If clipboardMode = 1 Then
+                list = list0
+                Call main_process()
+            Else
+                For n = 1 To goodFileNamesNumber
+                    list = list0
+                    orgFilename = orgFileNames(n)
+                    newFilename = newFileNames(n)
+                    newFilename0 = newFileNames(n)
+                    If frmRename.rbnAddFolder.Checked And Not Directory.Exists(newFolderPath) Then
+                        Try
+                            Directory.CreateDirectory(newFolderPath)
+                        Catch ex As Exception
+                            MessageBox.Show(message(17), "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Exit For
+                        End Try
+                    End If
+                    sameFileNameAnswer = 0
+                    Call main_process()
+                    ' キャンセル(4) stops the rest; いいえ(1) has skipped only this file.
+                    If sameFileNameAnswer = 4 Then Exit For
+                Next
+            End If
+        End If
+        Call enableButton()
+    End Sub
+#End Region
 #Region "置換リストクリア"
     Private Sub btnClearList_Click(sender As System.Object, e As System.EventArgs) Handles btnClearList.Click
         If MessageBox.Show(message(9), "MultiReplace", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then

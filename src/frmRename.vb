@@ -18,7 +18,7 @@ Public Class frmRename
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Dim addStr, addStr2, Flg As String
-        Dim k, n As Integer
+        Dim k As Integer
 
         If rbnAddString.Checked = True Then
             addStr = txtAddString.Text
@@ -42,6 +42,41 @@ Public Class frmRename
                     Exit Sub
                 End If
             Next
+        Else
+            addStr2 = txtAddFolder.Text
+
+            Flg = "\/:,;*?" & """" & "<>|"
+            If RTrim(addStr2) = "" Then
+                txtAddFolder.Text = caption(32)
+                addStr2 = caption(32)
+            End If
+
+            For k = 1 To Len(Flg)
+                If InStr(txtAddFolder.Text, Mid(Flg, k, 1), CompareMethod.Binary) <> 0 Then
+                    MessageBox.Show(message(2) & vbCrLf & _
+                   "                " & Flg, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End If
+            Next
+
+        End If
+        Call setNewFileNames()
+        FrmMain.displayFileNames()
+        ' Hide keeps the instance, so the entered text is still there next time.
+        Me.Hide()
+        FrmMain.btnStart.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Gives each dropped file its output name by the current choice; btnClose_Click and the drop
+    ''' on the main form both use it.
+    ''' </summary>
+    Public Sub setNewFileNames()
+        Dim addStr As String = txtAddString.Text
+        Dim addStr2 As String = txtAddFolder.Text
+        Dim k, n As Integer
+
+        If rbnAddString.Checked = True Then
             ' The name arrays are used from index 1 to goodFileNamesNumber.
             If goodFileNamesNumber >= 1 Then
                 For n = 1 To goodFileNamesNumber
@@ -61,22 +96,6 @@ Public Class frmRename
                 Next
             End If
         Else
-            addStr2 = txtAddFolder.Text
-
-            Flg = "\/:,;*?" & """" & "<>|"
-            If RTrim(addStr2) = "" Then
-                txtAddFolder.Text = caption(32)
-                addStr2 = caption(32)
-            End If
-
-            For k = 1 To Len(Flg)
-                If InStr(txtAddFolder.Text, Mid(Flg, k, 1), CompareMethod.Binary) <> 0 Then
-                    MessageBox.Show(message(2) & vbCrLf & _
-                   "                " & Flg, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Exit Sub
-                End If
-            Next
-
             If goodFileNamesNumber >= 1 Then
                 For n = 1 To goodFileNamesNumber
                     ' The file name stays the same and only the folder changes, for example defDir
@@ -89,10 +108,6 @@ Public Class frmRename
             ' This uses the box text, which equals addStr2 after the default was filled in.
             newFolderPath = defDrive & defDir & txtAddFolder.Text
         End If
-        FrmMain.displayFileNames()
-        ' Hide keeps the instance, so the entered text is still there next time.
-        Me.Hide()
-        FrmMain.btnStart.Enabled = True
     End Sub
 
     Private Sub rbnAddString_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbnAddString.CheckedChanged
