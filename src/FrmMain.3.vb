@@ -15,6 +15,8 @@ Partial Public Class FrmMain
 
     Private Sub chkSplitString_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles chkSplitString.CheckedChanged
+        ' While startingMode is 1 (load_config_file), the list being loaded is not overwritten.
+        If startingMode = 1 Then Exit Sub
         rewriteList()
         setCaption()
 

@@ -1,11 +1,14 @@
 Public Class StartTests
-    ''' <summary>The settings file lines in save_config_file's order; list 21 holds listText.</summary>
+    ''' <summary>
+    ''' The settings file lines in save_config_file's order: list 21 holds listText, list 0 "a,b",
+    ''' the current list is 0 and the split search is on.
+    ''' </summary>
     Friend Shared Function ConfigLines(ByVal listText As String) As List(Of String)
-        Dim l As New List(Of String) From {"for MultiReplace Ver3.3", "False", "True", " 21"}
+        Dim l As New List(Of String) From {"for MultiReplace Ver3.3", "False", "True", " 0"}
         For i = 0 To 99
             If i = 10 Then l.AddRange({"True", "(x)", "False", "True"})
             If i = 20 Then l.AddRange({"True", "False"})
-            l.AddRange({If(i = 21, listText, ""), If(i = 21, ";", ","), "False"})
+            l.AddRange({If(i = 21, listText, If(i = 0, "a,b", "")), If(i = 21, ";", ","), "False"})
         Next
         l.AddRange({"t1", "t2", "t3", "t4", "t5", "0", "21", "40", "60", "80", "B", "True", "False", "(x)"})
         For i = 1 To 11
@@ -27,6 +30,7 @@ Public Class StartTests
         Assert.Equal(";", f.txtReplaceSeparator.Text)
         Assert.True(f.chkRemoveSpace2.Checked)
         Assert.True(f.chkSplitString.Checked)
+        Assert.Equal("a,b", replaceList(0))
         Assert.True(f.RadioButton100.Parent Is f.TabPage5 And f.RadioButton81.Parent Is f.TabPage5)
     End Sub
 
