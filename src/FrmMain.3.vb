@@ -122,6 +122,47 @@ Handles chkReplaceMetacharacterMulti.CheckedChanged
 
 #End Region
 
+#Region "メニュー"
+    Private Sub NewFileNameNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles NewFileNameNToolStripMenuItem.Click
+        ' The dialog's 完了 enables btnStart again.
+        btnStart.Enabled = False
+        frmRename.Show()
+    End Sub
+
+    Private Sub TabNameTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles TabNameTToolStripMenuItem.Click
+        frmTabName.TextBox1.Text = Tabname1
+        frmTabName.TextBox2.Text = Tabname2
+        frmTabName.TextBox3.Text = Tabname3
+        frmTabName.TextBox4.Text = Tabname4
+        frmTabName.TextBox5.Text = Tabname5
+        btnStart.Enabled = False
+        frmTabName.Show()
+    End Sub
+
+    Private Sub InitializeIToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles InitializeIToolStripMenuItem.Click
+        If MessageBox.Show(message(10), "MultiReplace", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then
+            initialize()
+            setList()
+            setCaption()
+        End If
+    End Sub
+
+    Private Sub HelpHToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles HelpHToolStripMenuItem1.Click
+        frmHelp.Show()
+    End Sub
+
+    Private Sub VersionVToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles VersionVToolStripMenuItem.Click
+        frmVersion.Label1.Text = message(11)
+        frmVersion.Label2.Text = message(12)
+        frmVersion.Show()
+    End Sub
+#End Region
+
 #Region "クリップボード"
     Private Sub btnClipboard_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClipboard.Click
 
@@ -184,7 +225,7 @@ Handles chkReplaceMetacharacterMulti.CheckedChanged
 #End Region
 
 #Region "設定ファイルの保存・読み込み"
-    Private Sub SaveSettingSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveSettingSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveSettingSToolStripMenuItem.Click
 
         Dim Result As DialogResult
         Dim fullPath As String
@@ -211,7 +252,7 @@ Handles chkReplaceMetacharacterMulti.CheckedChanged
         End If
     End Sub
 
-    Private Sub LoadSettingLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadSettingLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadSettingLToolStripMenuItem.Click
         Dim Result As DialogResult
         Dim fullPath As String
 

@@ -709,6 +709,31 @@ Partial Public Class FrmMain
         Call enableButton()
     End Sub
 #End Region
+#Region "リスト整理"
+    ''' <summary>
+    ''' Puts the normalized list that checkList leaves in list0 into the editor; a list with an
+    ''' error stays as it is.
+    ''' </summary>
+    Private Sub btnOrderList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOrderList.Click
+        If checkList() = 1 Then
+            txtReplaceList.Text = list0
+            Call rewriteList()
+            Call setCaption()
+        End If
+    End Sub
+#End Region
+#Region "終了"
+    Private Sub btnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnd.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the settings for the next start's load_config_file.
+    ''' </summary>
+    Private Sub FrmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        save_config_file(configFile)
+    End Sub
+#End Region
 #Region "置換リストクリア"
     Private Sub btnClearList_Click(sender As System.Object, e As System.EventArgs) Handles btnClearList.Click
         If MessageBox.Show(message(9), "MultiReplace", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then

@@ -133,7 +133,7 @@ Partial Class frmTabName
         Me.btnClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnClose.Location = New System.Drawing.Point(174, 133)
         Me.btnClose.Name = "btnClose"
-        Me.btnClose.Size = New System.Drawing.Size(62, 21)
+        Me.btnClose.Size = New System.Drawing.Size(62, 23)
         Me.btnClose.TabIndex = 10
         Me.btnClose.Text = "完了"
         Me.btnClose.UseVisualStyleBackColor = True

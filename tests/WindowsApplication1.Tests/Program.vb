@@ -41,6 +41,10 @@ Module Program
         Return Global.WindowsApplication1.My.MyProject.Forms.frmRename
     End Function
 
+    Function frmTabNameForm() As frmTabName
+        Return Global.WindowsApplication1.My.MyProject.Forms.frmTabName
+    End Function
+
     Function ConfigFile() As String
         Return GetAppPath() & "MultiReplace.cfg"
     End Function
