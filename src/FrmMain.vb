@@ -626,7 +626,7 @@ Partial Public Class FrmMain
 #End Region
 
 #Region "ファイルのドロップ"
-    Private Sub FrmMain_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
+    Private Sub FrmMain_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
         Else
@@ -638,7 +638,7 @@ Partial Public Class FrmMain
     ''' Takes up to 500 dropped files (folders are left out) from index 1, in the folder of the
     ''' files, and names their outputs by frmRename's current choice.
     ''' </summary>
-    Private Sub FrmMain_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragDrop
+    Private Sub FrmMain_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragDrop
         Dim dropped As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
         Dim fileName As String
 
@@ -730,7 +730,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Saves the settings for the next start's load_config_file.
     ''' </summary>
-    Private Sub FrmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub FrmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         save_config_file(configFile)
     End Sub
 #End Region
