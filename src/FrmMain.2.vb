@@ -470,7 +470,8 @@ Partial Public Class FrmMain
     ''' </summary>
     Public Sub rewriteList()
 
-        replaceList(currentList) = txtReplaceList.Text
+        ' The editor may separate lines by LF alone (as under Mono); the list keeps them as CRLF.
+        replaceList(currentList) = Replace(Replace(txtReplaceList.Text, vbCrLf, vbLf), vbLf, vbCrLf)
         replaceSeparator(currentList) = txtReplaceSeparator.Text
         meta(currentList) = chkReplaceMetacharacterMulti.Checked
 
@@ -504,9 +505,8 @@ Partial Public Class FrmMain
         If currentTabText = "A" Then
             For i = 0 To 19
                 ' InStr returns the position of the first line break, so Left keeps the first line
-                ' plus its CR. For "ab" & vbCrLf & "cd" this is 3 characters; an empty list gives
-                ' "".
-                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf))
+                ' alone. For "ab" & vbCrLf & "cd" this is 2 characters; an empty list gives "".
+                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
                 ' Str puts a space before positive numbers, so " " & " 1" is cut to " 1" and " " &
                 ' " 20" to "20". optList_Click reads these two characters back.
                 optList(i).Text = Strings.Right(" " & Str(i + 1), 2) & ":" & tmpReplaceList
@@ -514,25 +514,25 @@ Partial Public Class FrmMain
         End If
         If currentTabText = "B" Then
             For i = 20 To 39
-                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf))
+                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
                 optList(i).Text = Strings.Right(" " & Str(i - 20 + 1), 2) & ":" & tmpReplaceList
             Next i
         End If
         If currentTabText = "C" Then
             For i = 40 To 59
-                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf))
+                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
                 optList(i).Text = Strings.Right(" " & Str(i - 40 + 1), 2) & ":" & tmpReplaceList
             Next i
         End If
         If currentTabText = "D" Then
             For i = 60 To 79
-                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf))
+                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
                 optList(i).Text = Strings.Right(" " & Str(i - 60 + 1), 2) & ":" & tmpReplaceList
             Next i
         End If
         If currentTabText = "E" Then
             For i = 80 To 99
-                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf))
+                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
                 optList(i).Text = Strings.Right(" " & Str(i - 80 + 1), 2) & ":" & tmpReplaceList
             Next i
         End If

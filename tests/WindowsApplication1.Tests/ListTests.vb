@@ -70,17 +70,18 @@ Public Class ListTests
         Assert.Equal("C third", f.TabPage3.Text)
         f.tabList.SelectedTab = f.TabPage3
         f.RadioButton43.PerformClick()
-        f.txtReplaceList.Text = "p|q"
+        f.txtReplaceList.Text = "p|q" & vbLf & "r|s"
         f.txtReplaceSeparator.Text = "|"
         Rename().optAddHead.Checked = True
         f.btnEnd.PerformClick()
         Assert.True(f.IsDisposed)
 
-        f = NewMain()
+        Assert.Empty(Answering(Sub() f = NewMain()))
         Assert.Same(f.TabPage3, f.tabList.SelectedTab)
         Assert.Equal("C third", f.TabPage3.Text)
         Assert.Equal(42, currentList)
-        Assert.Equal("p|q", f.txtReplaceList.Text)
+        Assert.Equal("p|q" & vbCrLf & "r|s", f.txtReplaceList.Text)
+        Assert.Equal(" 3:p|q", f.RadioButton43.Text)
         Assert.Equal("|", f.txtReplaceSeparator.Text)
         Assert.Equal({"りんご,みかん", ",", "True"}, {replaceList(0), replaceSeparator(0), CStr(meta(0))})
         Assert.True(f.chkSplitString.Checked And f.chkRemoveHeadSpace2.Checked And Not f.chkRemoveSpace.Checked)
