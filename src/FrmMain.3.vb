@@ -245,10 +245,9 @@ Handles chkReplaceMetacharacterMulti.CheckedChanged
         If Result = Windows.Forms.DialogResult.OK Then
             Console.WriteLine(SaveFileDialog1.FileName)
             fullPath = SaveFileDialog1.FileName
-            ' Only the file name is kept; the folder chosen in the dialog is not passed to
-            ' save_config_file.
+            ' The name is kept for the next dialog; the file goes to the folder chosen.
             settingFileName = Path.GetFileName(fullPath)
-            save_config_file(settingFileName)
+            save_config_file(fullPath)
         End If
     End Sub
 
@@ -272,9 +271,9 @@ Handles chkReplaceMetacharacterMulti.CheckedChanged
                 Beep()
                 MsgBox(message(16), , "MultiReplace")
             Else
-                ' As in saving, only the file name reaches load_config_file.
+                ' As in saving, the name is kept and the file is read from the folder chosen.
                 settingFileName = Path.GetFileName(fullPath)
-                load_config_file(settingFileName)
+                load_config_file(fullPath)
             End If
         End If
     End Sub
