@@ -216,8 +216,8 @@ Partial Public Class FrmMain
 
             'ワークファイル末尾の改行をカウント
             linecount = 0
-            ' Checked before WriteLine adds its own CRLF to the work file. That added CRLF also
-            ' means the clipboard work file is never zero length.
+            ' A text that ends in CRLF is written as it is; any other gets a CRLF from WriteLine,
+            ' which the last step strips again. So the clipboard work file is never zero length.
             If Len(clipboardText) >= 2 Then
                 If Strings.Right(clipboardText, 2) = vbCrLf Then
                     linecount = 1
@@ -226,7 +226,7 @@ Partial Public Class FrmMain
 
             'クリップボードの内容を元ファイルのワークファイルに保存
             Dim sw As New System.IO.StreamWriter(orgClipboardFile, False, System.Text.Encoding.UTF8)
-            sw.WriteLine(clipboardText)
+            If linecount = 1 Then sw.Write(clipboardText) Else sw.WriteLine(clipboardText)
             sw.Close()
 
             '置換対象ファイルを元ファイルのワークファイルに指定

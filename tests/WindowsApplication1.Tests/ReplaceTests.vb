@@ -25,6 +25,9 @@ Public Class ReplaceTests
         Assert.Equal(caption(5), f.lblNewFilename.Text)
         f.btnStart.PerformClick()
         Assert.Equal("みかんパイ" & vbCrLf & "みかん", Clipboard.GetText())
+        Clipboard.SetText("りんご" & vbCrLf)
+        f.btnStart.PerformClick()
+        Assert.Equal("みかん" & vbCrLf, Clipboard.GetText())
     End Sub
 
     <Fact>
