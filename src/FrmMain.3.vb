@@ -152,6 +152,7 @@ Handles chkReplaceMetacharacterMulti.CheckedChanged
 
     Private Sub HelpHToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles HelpHToolStripMenuItem1.Click
+        frmHelp.Text = caption(36)
         frmHelp.Show()
     End Sub
 
@@ -159,6 +160,7 @@ Handles chkReplaceMetacharacterMulti.CheckedChanged
         Handles VersionVToolStripMenuItem.Click
         frmVersion.Label1.Text = message(11)
         frmVersion.Label2.Text = message(12)
+        frmVersion.Text = caption(39)
         frmVersion.Show()
     End Sub
 #End Region
