@@ -239,10 +239,11 @@ Partial Public Class FrmMain
 
         '元ファイルの文字列をbuf1に読込
         size = New System.IO.FileInfo(orgFilename)
-        ' An empty source skips reading, replacement and trimming.
+        ' An empty source skips reading, replacement and trimming; its result is written empty.
         If size.Length = 0 Then
             buf1.Length = 0
             r.Close()
+            TextFileEncoding.SaveToFile(newFilename, "", Encoding1)
         Else
             ' This first trim pass works on the source lines before any replacement; the "2"
             ' options trim the result afterwards. Trailing blanks are cut before leading ones.

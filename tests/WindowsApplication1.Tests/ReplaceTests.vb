@@ -14,6 +14,11 @@ Public Class ReplaceTests
         f.btnStart.PerformClick()
         Assert.Equal(sjis.GetBytes("みかんとorange" & vbCrLf & "みかんを食べる" & vbCrLf), File.ReadAllBytes(d & "a(置換済).txt"))
         Assert.Equal(sjis.GetBytes("バナナとみかんを食べる" & vbCrLf & "orangeパイ"), File.ReadAllBytes(d & "b(置換済).txt"))
+        ' An empty file gives an empty result, not the previous file's.
+        File.WriteAllBytes(d & "c.txt", {})
+        Drop(f, d & "c.txt")
+        f.btnStart.PerformClick()
+        Assert.Empty(File.ReadAllBytes(d & "c(置換済).txt"))
     End Sub
 
     <Fact>
