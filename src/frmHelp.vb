@@ -12,11 +12,10 @@ Public Class frmHelp
         txtHelp.Left = 0
         txtHelp.Text = ""
 
-        ' The help file is looked up in the current directory, which can differ from the program
-        ' folder.
-        HelpText = CurDir()
-        ' Adds a backslash only when the path does not already end with one, as a root like "C:\"
-        ' does.
+        ' The help file is looked up in the program's folder.
+        HelpText = GetAppPath()
+        ' Adds a backslash only when the path does not already end with one, as the program's
+        ' folder does on Windows.
         If Strings.Right(HelpText, 1) <> "\" Then HelpText = HelpText & "\"
 
         HelpText = HelpText & "MultiReplace.txt"

@@ -110,10 +110,9 @@ Public Class ListTests
     <Fact>
     Public Sub HelpAndVersionShowTheirTexts()
         Dim f = Ready("")
-        Directory.SetCurrentDirectory(GetAppPath())
         f.HelpHToolStripMenuItem1.PerformClick()
         Dim help = Global.WindowsApplication1.My.MyProject.Forms.frmHelp
-        Assert.Equal(vbCrLf & String.Join(vbCrLf, File.ReadAllLines("MultiReplace.txt")), help.txtHelp.Text)
+        Assert.Equal(vbCrLf & String.Join(vbCrLf, File.ReadAllLines(Path.Combine(GetAppPath(), "MultiReplace.txt"))), help.txtHelp.Text)
         help.Close()
         f.VersionVToolStripMenuItem.PerformClick()
         Dim version = Global.WindowsApplication1.My.MyProject.Forms.frmVersion
