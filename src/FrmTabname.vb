@@ -8,7 +8,7 @@ Public Class frmTabName
         Me.Location = New Point(FrmMain.Left, FrmMain.Top)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Tabname1 = TextBox1.Text
         Tabname2 = TextBox2.Text
         Tabname3 = TextBox3.Text

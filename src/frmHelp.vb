@@ -4,7 +4,7 @@ Public Class frmHelp
     Private Sub frmHelp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim Fnum As Integer
-        Dim txtData, HelpText As String
+        Dim txtData, helpFile As String
 
         TopMost = True
         Me.Location = New Point(FrmMain.Left, FrmMain.Top)
@@ -13,16 +13,16 @@ Public Class frmHelp
         txtHelp.Text = ""
 
         ' The help file is looked up in the program's folder.
-        HelpText = GetAppPath()
+        helpFile = GetAppPath()
         ' Adds a backslash only when the path does not already end with one, as the program's
         ' folder does on Windows.
-        If Strings.Right(HelpText, 1) <> "\" Then HelpText = HelpText & "\"
+        If Strings.Right(helpFile, 1) <> "\" Then helpFile = helpFile & "\"
 
-        HelpText = HelpText & "MultiReplace.txt"
+        helpFile = helpFile & "MultiReplace.txt"
 
-        If Dir(HelpText) <> "" Then
+        If Dir(helpFile) <> "" Then
             Fnum = FreeFile()
-            FileOpen(Fnum, HelpText, OpenMode.Input)
+            FileOpen(Fnum, helpFile, OpenMode.Input)
             Do While Not EOF(Fnum)
                 txtData = LineInput(Fnum)
                 ' Every line gets a CrLf in front, so the text starts with an empty line.

@@ -17,7 +17,7 @@ Public Class frmRename
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Dim addStr, addStr2, Flg As String
+        Dim addStr, addStr2, invalidChars As String
         Dim k As Integer
 
         If rbnAddString.Checked = True Then
@@ -32,12 +32,12 @@ Public Class frmRename
 
             ' Characters rejected in a file name, comma and semicolon included. The check reads
             ' the box text, which is not trimmed.
-            Flg = "\/:,;*?" & """" & "<>|"
+            invalidChars = "\/:,;*?" & """" & "<>|"
 
-            For k = 1 To Len(Flg)
-                If InStr(txtAddString.Text, Mid(Flg, k, 1), CompareMethod.Binary) <> 0 Then
+            For k = 1 To Len(invalidChars)
+                If InStr(txtAddString.Text, Mid(invalidChars, k, 1), CompareMethod.Binary) <> 0 Then
                     MessageBox.Show(message(2) & vbCrLf & _
-                                    "                " & Flg, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                    "                " & invalidChars, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                     Exit Sub
                 End If
@@ -45,16 +45,16 @@ Public Class frmRename
         Else
             addStr2 = txtAddFolder.Text
 
-            Flg = "\/:,;*?" & """" & "<>|"
+            invalidChars = "\/:,;*?" & """" & "<>|"
             If RTrim(addStr2) = "" Then
                 txtAddFolder.Text = caption(32)
                 addStr2 = caption(32)
             End If
 
-            For k = 1 To Len(Flg)
-                If InStr(txtAddFolder.Text, Mid(Flg, k, 1), CompareMethod.Binary) <> 0 Then
+            For k = 1 To Len(invalidChars)
+                If InStr(txtAddFolder.Text, Mid(invalidChars, k, 1), CompareMethod.Binary) <> 0 Then
                     MessageBox.Show(message(2) & vbCrLf & _
-                   "                " & Flg, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                   "                " & invalidChars, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
             Next
