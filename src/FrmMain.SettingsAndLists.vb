@@ -91,7 +91,7 @@ Partial Public Class FrmMain
             Do Until EOF(fileNum) Or i >= 49
                 'ファイルから行を取り出す
                 tmp = LineInput(fileNum)
-                tmp = Replace(tmp, Chr(9), "")
+                tmp = Replace(tmp, vbTab, "")
                 tmp = LTrim(RTrim(tmp))
                 If InStr(tmp, "'") <> 0 Then tmp = Strings.Left(tmp, InStr(tmp, "'") - 1)
                 If tmp <> "" Then
@@ -101,23 +101,11 @@ Partial Public Class FrmMain
             Loop
 
             i = 0
-            Do Until EOF(fileNum) Or i >= 0
-                'ファイルから行を取り出す
-                tmp = LineInput(fileNum)
-                tmp = Replace(tmp, Chr(9), "")
-                tmp = LTrim(RTrim(tmp))
-                If InStr(tmp, "'") <> 0 Then tmp = Strings.Left(tmp, InStr(tmp, "'") - 1)
-                If tmp <> "" Then
-                    i = i + 1
-                End If
-            Loop
-
-            i = 0
             ' The next 17 counted lines fill message(1) to message(17).
             Do Until EOF(fileNum) Or i >= 17
                 'ファイルから行を取り出す
                 tmp = LineInput(fileNum)
-                tmp = Replace(tmp, Chr(9), "")
+                tmp = Replace(tmp, vbTab, "")
                 tmp = LTrim(RTrim(tmp))
                 If InStr(tmp, "'") <> 0 Then tmp = Strings.Left(tmp, InStr(tmp, "'") - 1)
                 If tmp <> "" Then
@@ -131,7 +119,7 @@ Partial Public Class FrmMain
             Do Until EOF(fileNum) Or i >= 6
                 'ファイルから行を取り出す
                 tmp = LineInput(fileNum)
-                tmp = Replace(tmp, Chr(9), "")
+                tmp = Replace(tmp, vbTab, "")
                 tmp = LTrim(RTrim(tmp))
                 If InStr(tmp, "'") <> 0 Then tmp = Strings.Left(tmp, InStr(tmp, "'") - 1)
                 If tmp <> "" Then

@@ -17,16 +17,13 @@ Partial Public Class FrmMain
     ''' an error. An empty list passes only when a trim option is checked.
     ''' </summary>
     Public Function checkList()
-        Dim linecount As Integer
         Dim buf1 As String
         Dim find As String
         Dim replaceText As String
-        Dim sb As New StringBuilder
         Dim testline As String
-        Dim testline2 As String
+        Dim lineNumber As Integer
         Dim rest As String
 
-        Dim obj_trim As String = " " & ChrW(&H3000) & ChrW(&H9)
         list = txtReplaceList.Text
 
         '改行コードをvbcrlfに統一する
@@ -35,7 +32,7 @@ Partial Public Class FrmMain
         list = Replace(list, vbCr, vbCrLf)
         ' Tabs are removed from the list outright. A tab can only be given as "\t" with the
         ' metacharacter option.
-        list = Replace(list, Chr(&H9), "")
+        list = Replace(list, vbTab, "")
         'リネーム機能の初期値を代入
         If RTrim(frmRename.txtAddString.Text) = "" Then
             frmRename.txtAddString.Text = caption(32)
@@ -43,7 +40,7 @@ Partial Public Class FrmMain
 
         '置換リストが未入力の場合
         If list = "" And chkRemoveSpace.Checked = False And chkRemoveSpace2.Checked = False And chkRemoveHeadSpace.Checked = False And chkRemoveHeadSpace2.Checked = False Then
-            linecount = MessageBox.Show(message(4), "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(message(4), "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Call enableButton()
             txtReplaceList.Focus()
             Return 0
@@ -54,7 +51,7 @@ Partial Public Class FrmMain
         ' Only the first character of the field is used as the separator. An empty field or a
         ' space is refused.
         If separator = "" Or separator = " " Then
-            linecount = MessageBox.Show(message(5), "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(message(5), "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Call enableButton()
             txtReplaceSeparator.Focus()
             Return 0
@@ -67,7 +64,7 @@ Partial Public Class FrmMain
             list = list & vbCrLf
         End If
 
-        testline2 = 0
+        lineNumber = 0
         '置換リストが空になるまで繰り返し
         Do Until list = ""
             ' Here the list always ends in CRLF and every break is CRLF, so InStr never returns 0
@@ -75,7 +72,7 @@ Partial Public Class FrmMain
             testline = Strings.Left(list, InStr(list, vbCrLf) - 1)
             '置換リストから一行と改行コード２文字を削除
             list = Mid(list, InStr(list, vbCrLf) + 2)
-            testline2 = CDbl(testline2) + 1
+            lineNumber = lineNumber + 1
             '置換前文字列が空白文字の場合、スキップ
             '左２文字が２つの区切り文字の場合、スキップ
             If Strings.Left(testline, 2) = separator & separator Then
@@ -89,7 +86,7 @@ Partial Public Class FrmMain
 
                 '１つ目の区切り文字が無ければエラー
                 If InStr(testline, separator) = 0 Then
-                    linecount = MessageBox.Show(message(6) + vbCrLf + vbCrLf + "[" + Str(testline2) + " ] " + testline, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show(message(6) + vbCrLf + vbCrLf + "[" + Str(lineNumber) + " ] " + testline, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return 0
                 End If
 
@@ -97,7 +94,7 @@ Partial Public Class FrmMain
 
                 'find全体が区切り文字の場合
                 If find = "" Then
-                    linecount = MessageBox.Show(message(7) + vbCrLf + vbCrLf + vbCrLf + "[" + Str(testline2) + " ] " + testline, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show(message(7) + vbCrLf + vbCrLf + vbCrLf + "[" + Str(lineNumber) + " ] " + testline, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return 0
                 End If
 
@@ -112,7 +109,7 @@ Partial Public Class FrmMain
                     rest = Mid(replaceText, InStr(replaceText, separator) + 1)
                     rest = RTrim(rest)
                     If rest <> "" Then
-                        linecount = MessageBox.Show(message(8) + vbCrLf + vbCrLf + vbCrLf + "[" + Str(testline2) + " ] " + testline, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show(message(8) + vbCrLf + vbCrLf + vbCrLf + "[" + Str(lineNumber) + " ] " + testline, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Return 0
                     Else
                         replaceText = Strings.Left(replaceText, InStr(replaceText, separator))
@@ -142,7 +139,7 @@ Partial Public Class FrmMain
     Public Sub main_process()
         Dim detectedEncoding As EncodingOperation.EncodingJP
         Dim crlf As Boolean
-        Dim linecount As Integer
+        Dim endsWithCrlf As Integer
         Dim count As Long
         Dim charcount As Long
         Dim size As System.IO.FileInfo
@@ -151,13 +148,11 @@ Partial Public Class FrmMain
         Dim replaceText As String
         Dim buf1 As StringBuilder = New StringBuilder
         Dim testline As String
-        Dim testline2 As String
-        Dim rest As String
-        Dim obj_trim As String = " " & ChrW(&H3000) & ChrW(&H9)
+        Dim obj_trim As String = " " & ChrW(&H3000) & vbTab
         Dim r As StreamReader
         Dim endPos As Long
         Dim contents0 As String
-        Dim encoded As Boolean
+        Dim failed As Boolean
         Dim answer As dlgSameFileName
         'グローバル変数
         '  sameFileNameAnswer:フラグ(0:未処理,1:中止,2:上書き,3:以降全て,4:キャンセル）
@@ -186,27 +181,27 @@ Partial Public Class FrmMain
                 'end of 出力ファイルが存在する場合の処理
             End If
 
-            contents0 = TextFileEncoding.LoadFromFile(orgFilename, detectedEncoding, True, encoded)
-            If encoded Then
+            contents0 = TextFileEncoding.LoadFromFile(orgFilename, detectedEncoding, True, failed)
+            If failed Then
                 'エンコードチェック失敗時
                 MessageBox.Show(message(16) + vbCrLf + data, "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
-            Encoding1 = detectedEncoding
-            encodeName = EncodingName(Encoding1)
+            textEncoding = detectedEncoding
+            encodeName = EncodingName(textEncoding)
             'ワークファイル末尾の改行をカウント
-            linecount = 0
+            endsWithCrlf = 0
             ' The ReadLine loops append CRLF to every line, so the result always ends in CRLF.
-            ' linecount records whether the source did, and the last step strips the extra CRLF
+            ' endsWithCrlf records whether the source did, and the last step strips the extra CRLF
             ' when it did not. For example, "a"+CRLF+"b" is written as "a"+CRLF+"b"+CRLF and then
             ' trimmed back.
             If Len(contents0) >= 2 Then
                 If Strings.Right(contents0, 2) = vbCrLf Then
-                    linecount = 1
+                    endsWithCrlf = 1
                 End If
             End If
 
-            TextFileEncoding.SaveToFile(orgTempFile, contents0, Encoding1)
+            TextFileEncoding.SaveToFile(orgTempFile, contents0, textEncoding)
             '置換対象ファイルを元ファイルのワークファイルに指定
             orgFilename = orgTempFile
             newFilename = newTempFile
@@ -215,27 +210,27 @@ Partial Public Class FrmMain
             clipboardText = Clipboard.GetText
 
             'ワークファイル末尾の改行をカウント
-            linecount = 0
+            endsWithCrlf = 0
             ' A text that ends in CRLF is written as it is; any other gets a CRLF from WriteLine,
             ' which the last step strips again. So the clipboard work file is never zero length.
             If Len(clipboardText) >= 2 Then
                 If Strings.Right(clipboardText, 2) = vbCrLf Then
-                    linecount = 1
+                    endsWithCrlf = 1
                 End If
             End If
 
             'クリップボードの内容を元ファイルのワークファイルに保存
             Dim sw As New System.IO.StreamWriter(orgClipboardFile, False, System.Text.Encoding.UTF8)
-            If linecount = 1 Then sw.Write(clipboardText) Else sw.WriteLine(clipboardText)
+            If endsWithCrlf = 1 Then sw.Write(clipboardText) Else sw.WriteLine(clipboardText)
             sw.Close()
 
             '置換対象ファイルを元ファイルのワークファイルに指定
-            Encoding1 = EncodingOperation.EncodingJP.UTF8
+            textEncoding = EncodingOperation.EncodingJP.UTF8
             orgFilename = orgClipboardFile
             newFilename = newClipboardFile
         End If
 
-        r = New StreamReader(orgFilename, TextFileEncoding.GetEncoding(Encoding1))
+        r = New StreamReader(orgFilename, TextFileEncoding.GetEncoding(textEncoding))
 
         '元ファイルの文字列をbuf1に読込
         size = New System.IO.FileInfo(orgFilename)
@@ -243,7 +238,7 @@ Partial Public Class FrmMain
         If size.Length = 0 Then
             buf1.Length = 0
             r.Close()
-            TextFileEncoding.SaveToFile(newFilename, "", Encoding1)
+            TextFileEncoding.SaveToFile(newFilename, "", textEncoding)
         Else
             ' This first trim pass works on the source lines before any replacement; the "2"
             ' options trim the result afterwards. Trailing blanks are cut before leading ones.
@@ -307,15 +302,12 @@ Partial Public Class FrmMain
                     list = list & vbCrLf
                 End If
 
-                testline2 = 0
-
                 ' Parsing mirrors checkList but without its error checks, so each kept line must
                 ' already contain the separator. Without one, InStr returns 0 and the Left length
                 ' becomes -1, which Left rejects.
                 Do Until list = ""
                     testline = Strings.Left(list, InStr(list, vbCrLf) - 1)
                     list = Mid(list, InStr(list, vbCrLf) + 2)
-                    testline2 = CDbl(testline2) + 1
                     If Strings.Left(testline, 2) = separator & separator Then
                     ElseIf Replace(Replace(testline, " ", ""), ChrW(&H3000), "") = "" Then
                         testline = ""
@@ -328,8 +320,6 @@ Partial Public Class FrmMain
                         replaceText = Mid(testline, InStr(testline, separator) + 1)
 
                         If InStr(replaceText, separator) <> 0 Then
-                            rest = Mid(replaceText, InStr(replaceText, separator) + 1)
-                            rest = RTrim(rest)
                             replaceText = Strings.Left(replaceText, InStr(replaceText, separator))
                         End If
 
@@ -363,9 +353,9 @@ Partial Public Class FrmMain
                             ' used.
                             For charcount = 1 To Len(find) - 1
                                 If charcount <= Len(replaceText) Then
-                                    buf1.Replace(Strings.Left(find, CInt(charcount)) + vbCrLf + Strings.Right(find, Len(find) - charcount), Strings.Left(replaceText, CInt(charcount)) + vbCrLf + Strings.Right(replaceText, Len(replaceText) - charcount))
+                                    buf1.Replace(Strings.Left(find, charcount) + vbCrLf + Strings.Right(find, Len(find) - charcount), Strings.Left(replaceText, charcount) + vbCrLf + Strings.Right(replaceText, Len(replaceText) - charcount))
                                 Else
-                                    buf1.Replace(Strings.Left(find, CInt(charcount)) + vbCrLf + Strings.Right(find, Len(find) - charcount), replaceText & vbCrLf)
+                                    buf1.Replace(Strings.Left(find, charcount) + vbCrLf + Strings.Right(find, Len(find) - charcount), replaceText & vbCrLf)
                                 End If
                             Next
                         End If
@@ -375,7 +365,7 @@ Partial Public Class FrmMain
             End If
 
             'buf1を新しいファイルに保存
-            TextFileEncoding.SaveToFile(newFilename, buf1.ToString, Encoding1)
+            TextFileEncoding.SaveToFile(newFilename, buf1.ToString, textEncoding)
 
             r.Close()
 
@@ -386,7 +376,7 @@ Partial Public Class FrmMain
 
                     ' The result is read whole once only to learn whether it ends in CRLF, then
                     ' read again line by line.
-                    Dim r1 As New StreamReader(newFilename, TextFileEncoding.GetEncoding(Encoding1))
+                    Dim r1 As New StreamReader(newFilename, TextFileEncoding.GetEncoding(textEncoding))
                     contents = r1.ReadToEnd
 
                     'ワークファイル末尾の改行をカウント
@@ -399,7 +389,7 @@ Partial Public Class FrmMain
 
                     r1.Close()
 
-                    Dim r2 As New StreamReader(newFilename, TextFileEncoding.GetEncoding(Encoding1))
+                    Dim r2 As New StreamReader(newFilename, TextFileEncoding.GetEncoding(textEncoding))
                     buf1.Length = 0
                     testline = r2.ReadLine()
                     Do Until testline Is Nothing
@@ -448,7 +438,7 @@ Partial Public Class FrmMain
                     End If
 
                     'buf1を新しいワークファイルに保存
-                    TextFileEncoding.SaveToFile(newFilename, buf1.ToString, Encoding1)
+                    TextFileEncoding.SaveToFile(newFilename, buf1.ToString, textEncoding)
                 Else
                     Dim r3 As New StreamReader(newFilename, System.Text.Encoding.UTF8)
                     contents = r3.ReadToEnd
@@ -513,7 +503,7 @@ Partial Public Class FrmMain
                     End If
 
                     'buf1を新しいワークファイルに保存
-                    TextFileEncoding.SaveToFile(newFilename, buf1.ToString, Encoding1)
+                    TextFileEncoding.SaveToFile(newFilename, buf1.ToString, textEncoding)
                 End If
             End If
         End If
@@ -521,15 +511,15 @@ Partial Public Class FrmMain
         '結果ファイルを元の文字コードに直す
         If clipboardMode = 0 Then
             'エンコードを元に戻す
-            contents0 = TextFileEncoding.LoadFromFile(newTempFile, Encoding1, True, True)
+            contents0 = TextFileEncoding.LoadFromFile(newTempFile, textEncoding, True, True)
             '元ファイル末尾に改行が無かったら最後の改行を削除
-            If linecount = 0 And Len(contents0) >= 2 Then
+            If endsWithCrlf = 0 And Len(contents0) >= 2 Then
                 If Strings.Right(contents0, 2) = vbCrLf Then
                     contents0 = Strings.Left(contents0, Len(contents0) - 2)
                 End If
             End If
             ' A False return from the save shows message 15, and the run still ends normally.
-            If TextFileEncoding.SaveToFile(newFilename0, contents0, Encoding1) = False Then
+            If TextFileEncoding.SaveToFile(newFilename0, contents0, textEncoding) = False Then
                 MessageBox.Show(message(15), "MultiReplace", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
 
@@ -541,7 +531,7 @@ Partial Public Class FrmMain
 
             r5.Close()
             '元ファイル末尾に改行が無かったら最後の改行を削除
-            If linecount = 0 And Len(clipboardText) >= 2 Then
+            If endsWithCrlf = 0 And Len(clipboardText) >= 2 Then
                 If Strings.Right(clipboardText, 2) = vbCrLf Then
                     clipboardText = Strings.Left(clipboardText, Len(clipboardText) - 2)
                 End If

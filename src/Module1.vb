@@ -63,7 +63,7 @@ Module Module1
     Public newClipboardFile As String
     Public orgTempFile As String
     Public newTempFile As String
-    Public Encoding1 As EncodingJP
+    Public textEncoding As EncodingJP
     Public encodeName As String
     Public orgFilename0 As String
     Public newFilename0 As String
