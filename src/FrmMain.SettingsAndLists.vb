@@ -493,39 +493,39 @@ Partial Public Class FrmMain
         TabPage5.Text = "E " + Tabname5
 
         Dim i As Integer
-        Dim tmpReplaceList As String
+        Dim firstLine As String
         If currentTabText = "A" Then
             For i = 0 To 19
                 ' InStr returns the position of the first line break, so Left keeps the first line
                 ' alone. For "ab" & vbCrLf & "cd" this is 2 characters; an empty list gives "".
-                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
+                firstLine = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
                 ' Str puts a space before positive numbers, so " " & " 1" is cut to " 1" and " " &
                 ' " 20" to "20". optList_Click reads these two characters back.
-                optList(i).Text = Strings.Right(" " & Str(i + 1), 2) & ":" & tmpReplaceList
+                optList(i).Text = Strings.Right(" " & Str(i + 1), 2) & ":" & firstLine
             Next i
         End If
         If currentTabText = "B" Then
             For i = 20 To 39
-                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
-                optList(i).Text = Strings.Right(" " & Str(i - 20 + 1), 2) & ":" & tmpReplaceList
+                firstLine = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
+                optList(i).Text = Strings.Right(" " & Str(i - 20 + 1), 2) & ":" & firstLine
             Next i
         End If
         If currentTabText = "C" Then
             For i = 40 To 59
-                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
-                optList(i).Text = Strings.Right(" " & Str(i - 40 + 1), 2) & ":" & tmpReplaceList
+                firstLine = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
+                optList(i).Text = Strings.Right(" " & Str(i - 40 + 1), 2) & ":" & firstLine
             Next i
         End If
         If currentTabText = "D" Then
             For i = 60 To 79
-                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
-                optList(i).Text = Strings.Right(" " & Str(i - 60 + 1), 2) & ":" & tmpReplaceList
+                firstLine = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
+                optList(i).Text = Strings.Right(" " & Str(i - 60 + 1), 2) & ":" & firstLine
             Next i
         End If
         If currentTabText = "E" Then
             For i = 80 To 99
-                tmpReplaceList = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
-                optList(i).Text = Strings.Right(" " & Str(i - 80 + 1), 2) & ":" & tmpReplaceList
+                firstLine = Strings.Left(replaceList(i), InStr(replaceList(i) & vbCrLf, vbCrLf) - 1)
+                optList(i).Text = Strings.Right(" " & Str(i - 80 + 1), 2) & ":" & firstLine
             Next i
         End If
 
@@ -595,11 +595,11 @@ Partial Public Class FrmMain
 
         Call rewriteList()
 
-        Dim tmp As RadioButton = DirectCast(sender, RadioButton)
+        Dim clicked As RadioButton = DirectCast(sender, RadioButton)
 
         ' The number in the label is 1 to 20 within the tab. For " 5" on tab B: 5 - 1 = 4, plus
         ' (66 - 65) * 20 gives list 24.
-        currentList = CInt(Val(Strings.Left(tmp.Text, 2)) - 1)
+        currentList = CInt(Val(Strings.Left(clicked.Text, 2)) - 1)
         currentList = currentList + (Asc(currentTabText) - 65) * 20
         Call setList()
         Call setCaption()

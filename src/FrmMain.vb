@@ -153,7 +153,7 @@ Partial Public Class FrmMain
         Dim endPos As Long
         Dim contents0 As String
         Dim failed As Boolean
-        Dim answer As dlgSameFileName
+        Dim dialog As dlgSameFileName
         'グローバル変数
         '  sameFileNameAnswer:フラグ(0:未処理,1:中止,2:上書き,3:以降全て,4:キャンセル）
 
@@ -165,9 +165,9 @@ Partial Public Class FrmMain
                 ' The dialog reports through the global sameFileNameAnswer. If it leaves the value
                 ' at 0, the run goes on as for 2 and overwrites.
                 sameFileNameAnswer = 0
-                answer = New dlgSameFileName
-                answer.ShowDialog(Me)
-                answer.Dispose()
+                dialog = New dlgSameFileName
+                dialog.ShowDialog(Me)
+                dialog.Dispose()
 
                 '中止(1)(4)キャンセル
                 If sameFileNameAnswer = 1 Or sameFileNameAnswer = 4 Then

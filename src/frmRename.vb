@@ -17,7 +17,7 @@ Public Class frmRename
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Dim addStr, addStr2, invalidChars As String
+        Dim addStr, folderName, invalidChars As String
         Dim k As Integer
 
         If rbnAddString.Checked = True Then
@@ -43,12 +43,12 @@ Public Class frmRename
                 End If
             Next
         Else
-            addStr2 = txtAddFolder.Text
+            folderName = txtAddFolder.Text
 
             invalidChars = "\/:,;*?" & """" & "<>|"
-            If RTrim(addStr2) = "" Then
+            If RTrim(folderName) = "" Then
                 txtAddFolder.Text = caption(32)
-                addStr2 = caption(32)
+                folderName = caption(32)
             End If
 
             For k = 1 To Len(invalidChars)
@@ -73,7 +73,7 @@ Public Class frmRename
     ''' </summary>
     Public Sub setNewFileNames()
         Dim addStr As String = txtAddString.Text
-        Dim addStr2 As String = txtAddFolder.Text
+        Dim folderName As String = txtAddFolder.Text
         Dim k, n As Integer
 
         If rbnAddString.Checked = True Then
@@ -101,11 +101,11 @@ Public Class frmRename
                     ' The file name stays the same and only the folder changes, for example defDir
                     ' & "done\" & "a.txt".
                     fileNamesNewFn(n) = fileNamesOrgFn(n)
-                    newFileNames(n) = defDrive & defDir & addStr2 & "\" & fileNamesOrgFn(n)
+                    newFileNames(n) = defDrive & defDir & folderName & "\" & fileNamesOrgFn(n)
                     orgFileNames(n) = defDrive & defDir & fileNamesOrgFn(n)
                 Next
             End If
-            ' This uses the box text, which equals addStr2 after the default was filled in.
+            ' This uses the box text, which equals folderName after the default was filled in.
             newFolderPath = defDrive & defDir & txtAddFolder.Text
         End If
     End Sub
