@@ -17,17 +17,14 @@ Public Class frmRename
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Dim addStr, folderName, invalidChars As String
+        Dim invalidChars As String
         Dim k As Integer
 
         If rbnAddString.Checked = True Then
-            addStr = txtAddString.Text
-
             ' Blank or all-space input is replaced by caption(32) and written back to the box, so
             ' the check below tests the default.
-            If RTrim(addStr) = "" Then
+            If RTrim(txtAddString.Text) = "" Then
                 txtAddString.Text = caption(32)
-                addStr = caption(32)
             End If
 
             ' Characters rejected in a file name, comma and semicolon included. The check reads
@@ -43,12 +40,9 @@ Public Class frmRename
                 End If
             Next
         Else
-            folderName = txtAddFolder.Text
-
             invalidChars = "\/:,;*?" & """" & "<>|"
-            If RTrim(folderName) = "" Then
+            If RTrim(txtAddFolder.Text) = "" Then
                 txtAddFolder.Text = caption(32)
-                folderName = caption(32)
             End If
 
             For k = 1 To Len(invalidChars)
@@ -105,7 +99,6 @@ Public Class frmRename
                     orgFileNames(n) = defDrive & defDir & fileNamesOrgFn(n)
                 Next
             End If
-            ' This uses the box text, which equals folderName after the default was filled in.
             newFolderPath = defDrive & defDir & txtAddFolder.Text
         End If
     End Sub
